@@ -4,6 +4,48 @@ Partial Public Class MainWindow
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' Fills DG2 with one row per cutter of the tool table. The first Cim:Table lists the cutters,
+    ''' the second the holders and spindles; each header names the columns by their N. A column
+    ''' such as ﾎﾙﾀﾞ上部径#2 takes the holder dimension of that level through GetHolder, any other
+    ''' the cutter's cell of that name. A name the header lacks leaves the cell empty.
+    ''' </summary>
+    Private Function GetToolValue(ByVal document As XmlDocument) As Integer
+
+        Dim xns As New XmlNamespaceManager(document.NameTable)
+        xns.AddNamespace("Cim", document.DocumentElement.GetNamespaceOfPrefix("Cim"))
+
+        Dim tables As XmlNodeList = document.DocumentElement.SelectNodes("Cim:Table", xns)
+        If tables.Count < 2 Then Return 0
+
+        Dim rows As XmlNodeList = tables(0).SelectNodes("Cim:Row", xns)
+        If rows.Count > 0 Then DG2.Rows.Add(rows.Count)
+
+        Dim r As Integer
+        Dim c As Integer
+        Dim m As System.Text.RegularExpressions.Match
+        Dim hNode As XmlNode
+        Dim xNode As XmlNode
+
+        For r = 0 To rows.Count - 1
+            For c = 0 To DG2.ColumnCount - 1
+                xNode = Nothing
+                m = System.Text.RegularExpressions.Regex.Match(DG2.Columns(c).HeaderText, "^(ﾎﾙﾀﾞ|ｽﾋﾟﾝﾄﾞﾙ)(.+)#(\d+)$")
+                If m.Success Then
+                    hNode = tables(1).SelectSingleNode("Cim:Header/Cim:Cl_list/Cim:Cl[text()=""" & m.Groups(2).Value & """]", xns)
+                    If hNode IsNot Nothing Then xNode = GetHolder(m.Groups(3).Value, If(m.Groups(1).Value = "ﾎﾙﾀﾞ", "Holder", "Spindle"), hNode.Attributes("N").Value, rows(r), tables(1), xns)
+                Else
+                    hNode = tables(0).SelectSingleNode("Cim:Header/Cim:Cl_list/Cim:Cl[text()=""" & DG2.Columns(c).HeaderText & """]", xns)
+                    If hNode IsNot Nothing Then xNode = rows(r).SelectSingleNode("Cim:Cl_list/Cim:Cl[@N=""" & hNode.Attributes("N").Value & """]", xns)
+                End If
+                If xNode IsNot Nothing Then DG2.Rows(r).Cells(c).Value = xNode.InnerText
+            Next
+        Next
+
+        Return 0
+
+    End Function
+
+    ''' <summary>
     ''' Returns cell Getp from the first row whose cell 0 matches the tool type, or Nothing unless
     ''' the tool's first child has cell 5 equal to 1 and a cell 3.
     ''' </summary>

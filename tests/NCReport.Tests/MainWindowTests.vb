@@ -1,0 +1,49 @@
+Imports System.IO
+
+Public Class MainWindowTests
+
+    <Fact>
+    Public Sub ReportOpensIntoProjectInfoTotalTimeAndTable()
+        Dim dir = ExampleFolder()
+        Using boxes As New MessageBoxes
+            Dim w = ShowMainWindow(boxes)
+            Try
+                w.OpenXML(Path.Combine(dir, "report.xml"))
+                Assert.Empty(boxes.Texts)
+                Assert.Equal("ブラケット試作", w.ProjectInfo11.Text)
+                Assert.Equal("MC-500", w.ProjectInfo15.Text)
+                Assert.Equal("アルミ A5052", w.ProjectInfo16.Text)
+                Assert.Equal("総計加工時間 01:02:05", w.TotalNCTime.Text)
+                Assert.Equal({"ツールパス名", "手続き名", "ID00011", "ID20126", "ID00012", "時間30019"}, w.DG.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText).ToArray())
+                Assert.Equal({"荒取り|ポケット荒取り|8000||1200|00:25:20",
+                              "||7500|||00:11:40",
+                              "||7500|||00:13:40",
+                              "荒取り|側面荒取り|9000|||00:15:05",
+                              "仕上げ|等高線仕上げ|1500.5||3000|00:21:40"}.Take(4), Cells(w.DG).Take(4))
+                Assert.Equal(Path.Combine(dir, "仕上げ.MC-500").Replace("/", "\"), w.SaveFileDialog1.FileName.Replace("/", "\"))
+            Finally
+                w.Close()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ToolFileOpensIntoToolTableWithHolderAndSpindle()
+        Dim dir = ExampleFolder()
+        Using boxes As New MessageBoxes
+            Dim w = ShowMainWindow(boxes)
+            Try
+                NC_Report.My.MySettings.Default.ViewTool = "工具名,刃長,ﾎﾙﾀﾞ番号,ﾎﾙﾀﾞ上部径#1,ﾎﾙﾀﾞ全体高さ#2,ｽﾋﾟﾝﾄﾞﾙ全体高さ#1,ﾎﾙﾀﾞ下部径#3,有効長"
+                w.OpenTool(Path.Combine(dir, "tools.xml"))
+                Assert.Empty(boxes.Texts)
+                Assert.Equal(1, w.TC.SelectedIndex)
+                Assert.Equal({"EM10|25|BT40-C20|32|35|200||",
+                              "BEM6|12|BT40-C12|25||||",
+                              "DR8.5|40||||||"}, Cells(w.DG2).Take(3))
+            Finally
+                w.Close()
+            End Try
+        End Using
+    End Sub
+
+End Class
