@@ -17,7 +17,7 @@ Partial Public Class MainWindow
         Dim sMsg As String = ""
 
         ' データグリッド、プロジェクト情報
-        sMsg &= SaveFileDialog1.FileName.Substring(0, SaveFileDialog1.FileName.LastIndexOf("\")) & "\" & cPicName & ControlChars.NewLine
+        sMsg &= Path.Combine(Path.GetDirectoryName(SaveFileDialog1.FileName), cPicName) & ControlChars.NewLine
 
         sMsg &= "[Provider Info]" & ControlChars.NewLine
         sMsg &= ProviderInfo1.Text & ControlChars.NewLine
@@ -103,10 +103,10 @@ Partial Public Class MainWindow
 
         ' 画像を保存
         Try
-            sPicFile = Format(Now(), "yyyyMMdd_hhmmss") & ".png"
+            sPicFile = Format(Now(), "yyyyMMdd_HHmmss") & ".png"
             ' The picture goes into the folder of the chosen report file. Its name comes from the
-            ' current time, using a 12-hour clock.
-            wPicFile = SaveFileDialog1.FileName.Substring(0, SaveFileDialog1.FileName.LastIndexOf("\")) & "\" & sPicFile
+            ' current time, using a 24-hour clock.
+            wPicFile = Path.Combine(Path.GetDirectoryName(SaveFileDialog1.FileName), sPicFile)
             ' If the box has no image, the exception is caught here and the page is still written.
             PictureBox1.Image.Save(wPicFile, ImageFormat.Png)
         Catch

@@ -752,9 +752,8 @@ Partial Public Class MainWindow
         nNodeList = xmlfile.SelectNodes("/NCCustomReport/ToolPath/Procedure/ToolsList/Tool/CyclesList/CycleData")
         RowCnt += nNodeList.Count
 
-        ' Adds one fewer row than needed, because the grid is expected to already hold one row.
-        ' With 0 or 1 rows nothing is added.
-        If RowCnt > 1 Then DG.Rows.Add(RowCnt - 1)
+        ' Adds every row that is filled below. With 0 rows nothing is added.
+        If RowCnt > 0 Then DG.Rows.Add(RowCnt)
         ' Reset so that writing starts at the first grid row.
         RowCnt = 0
 
@@ -859,7 +858,7 @@ Partial Public Class MainWindow
         Try
             ' Image.FromFile keeps the file open for as long as the image is in use. A missing or
             ' unreadable file lands in the Catch, and the box keeps its previous image.
-            PictureBox1.Image = Image.FromFile(cDir & "\" & cPicName)
+            PictureBox1.Image = Image.FromFile(System.IO.Path.Combine(cDir, cPicName))
         Catch ex As Exception
             Return -1
         End Try

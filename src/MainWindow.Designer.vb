@@ -490,6 +490,7 @@ Partial Class MainWindow
         '
         'DG
         '
+        Me.DG.AllowUserToAddRows = False
         Me.DG.AllowUserToDeleteRows = False
         Me.DG.AllowUserToResizeRows = False
         DataGridViewCellStyle1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
@@ -517,6 +518,7 @@ Partial Class MainWindow
         '
         'DG2
         '
+        Me.DG2.AllowUserToAddRows = False
         Me.DG2.AllowUserToDeleteRows = False
         Me.DG2.AllowUserToResizeRows = False
         DataGridViewCellStyle2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))

@@ -85,11 +85,10 @@ Partial Public Class MainWindow
             Dim pic As String = ""
             Dim ch As String = ""
 
-            ' Any failure here, such as no image or no backslash in the path, only skips the
-            ' picture.
+            ' Any failure here, such as no image, only skips the picture.
             Try
-                ch = Format(Now, "yyyyMMdd_hhmmss") + ".png"
-                pic = Me.SaveFileDialog1.FileName.Substring(0, Me.SaveFileDialog1.FileName.LastIndexOf("\")) & "\" & ch
+                ch = Format(Now, "yyyyMMdd_HHmmss") + ".png"
+                pic = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(Me.SaveFileDialog1.FileName), ch)
                 Me.PictureBox1.Image.Save(pic, System.Drawing.Imaging.ImageFormat.Png)
                 ' The picture is 300 points high and its width follows the image's aspect ratio,
                 ' so an 800x600 image becomes 400 wide.

@@ -1,6 +1,9 @@
 Imports System.IO
 Imports System.Reflection
 
+' The forms and My.Settings are shared by every test, so the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Closes each message box the program shows while a test runs, keeping its text, and answers
 ''' with Answer. Its timer ticks in the message box's own loop, on the test's thread.

@@ -19,7 +19,8 @@ Public Class MainWindowTests
                               "||7500|||00:11:40",
                               "||7500|||00:13:40",
                               "荒取り|側面荒取り|9000|||00:15:05",
-                              "仕上げ|等高線仕上げ|1500.5||3000|00:21:40"}.Take(4), Cells(w.DG).Take(4))
+                              "仕上げ|等高線仕上げ|1500.5||3000|00:21:40"}, Cells(w.DG))
+                Assert.Equal(New Size(240, 166), w.PictureBox1.Image.Size)
                 Assert.Equal(Path.Combine(dir, "仕上げ.MC-500").Replace("/", "\"), w.SaveFileDialog1.FileName.Replace("/", "\"))
             Finally
                 w.Close()
@@ -39,7 +40,7 @@ Public Class MainWindowTests
                 Assert.Equal(1, w.TC.SelectedIndex)
                 Assert.Equal({"EM10|25|BT40-C20|32|35|200||",
                               "BEM6|12|BT40-C12|25||||",
-                              "DR8.5|40||||||"}, Cells(w.DG2).Take(3))
+                              "DR8.5|40||||||"}, Cells(w.DG2))
             Finally
                 w.Close()
             End Try
