@@ -171,7 +171,7 @@ Partial Public Class MainWindow
             System.Runtime.InteropServices.Marshal.ReleaseComObject(newSheet)
             System.Runtime.InteropServices.Marshal.ReleaseComObject(newBook)
             System.Runtime.InteropServices.Marshal.ReleaseComObject(NewXL)
-        Finally
+        Catch
         End Try
     End Function
 #End Region

@@ -66,4 +66,86 @@ Public Class SaveTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Saves the example as Excel with the given sheet choice and returns the stand-in's file.
+    ''' </summary>
+    Private Function SaveExcel(ByVal saveType As String, ByVal dir As String) As String()
+        Using boxes As New MessageBoxes
+            Dim w = OpenExample(boxes, dir)
+            Try
+                NC_Report.My.MySettings.Default.SaveType = saveType
+                w.ProviderInfo1.Text = "株式会社 見本" & vbCrLf & "東京都"
+                w.SaveFileDialog1.FileName = dir & "/book"
+                Run(w, "SaveExcel")
+                Assert.Equal({dir & "/book.xls に出力しました"}, boxes.Texts)
+                Dim lines = File.ReadAllLines(dir & "/book.xls")
+                Assert.Equal("31" & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & "日時 " & w.ProjectInfo14.Text, lines(5))
+                Assert.Matches("^picture\t" & Text.RegularExpressions.Regex.Escape(dir) & "/\d{8}_\d{6}\.png\t433\.7\d*\t300$", lines.Single(Function(l) l.StartsWith("picture")))
+                Return lines
+            Finally
+                w.Close()
+            End Try
+        End Using
+    End Function
+
+    Private Shared ReadOnly InfoBlocks As String() = {
+        "[Picture]",
+        "27" & vbTab & "プロバイダ情報" & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & "プロジェクト情報",
+        "28" & vbTab & "株式会社 見本" & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & "名称 ブラケット試作",
+        "29" & vbTab & "東京都" & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & "担当 ",
+        "30" & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & "部署 "}
+
+    <Fact>
+    Public Sub SaveExcelOnOneSheetPutsTableUnderTheInfoBlocks()
+        Dim lines = SaveExcel("1", ExampleFolder())
+        Assert.Equal(InfoBlocks, lines.Take(5))
+        Assert.Equal({"32" & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & "機械 MC-500",
+                      "33" & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & "備考 アルミ A5052"}, lines.Skip(6).Take(2))
+        Assert.Equal({"37" & vbTab & "ツールパス名" & vbTab & "手続き名" & vbTab & "ID00011" & vbTab & "ID20126" & vbTab & "ID00012" & vbTab & "時間30019",
+                      "38" & vbTab & "荒取り" & vbTab & "ポケット荒取り" & vbTab & "8000" & vbTab & vbTab & "1200" & vbTab & "00:25:20",
+                      "39" & vbTab & vbTab & vbTab & "7500" & vbTab & vbTab & vbTab & "00:11:40",
+                      "40" & vbTab & vbTab & vbTab & "7500" & vbTab & vbTab & vbTab & "00:13:40",
+                      "41" & vbTab & "荒取り" & vbTab & "側面荒取り" & vbTab & "9000" & vbTab & vbTab & vbTab & "00:15:05",
+                      "42" & vbTab & "仕上げ" & vbTab & "等高線仕上げ" & vbTab & "1500.5" & vbTab & vbTab & "3000" & vbTab & "00:21:40",
+                      "44" & vbTab & "工具名" & vbTab & "ﾎﾙﾀﾞ全体高さ#1",
+                      "45" & vbTab & "EM10" & vbTab & "60",
+                      "46" & vbTab & "BEM6" & vbTab & "50",
+                      "47" & vbTab & "DR8.5"}, lines.Skip(8).Take(10))
+        Assert.Equal({"[Sheet2]", "[Sheet3]"}, lines.Skip(19))
+    End Sub
+
+    <Fact>
+    Public Sub SaveExcelOnTwoSheetsPutsTableOnSheetNamedTable()
+        Dim lines = SaveExcel("2", ExampleFolder())
+        Assert.Equal(InfoBlocks, lines.Take(5))
+        Assert.Equal({"[Table]",
+                      "1" & vbTab & "ツールパス名" & vbTab & "手続き名" & vbTab & "ID00011" & vbTab & "ID20126" & vbTab & "ID00012" & vbTab & "時間30019",
+                      "2" & vbTab & "荒取り" & vbTab & "ポケット荒取り" & vbTab & "8000" & vbTab & vbTab & "1200" & vbTab & "00:25:20"}, lines.Skip(9).Take(3))
+        Assert.Equal({"6" & vbTab & "仕上げ" & vbTab & "等高線仕上げ" & vbTab & "1500.5" & vbTab & vbTab & "3000" & vbTab & "00:21:40",
+                      "8" & vbTab & "工具名" & vbTab & "ﾎﾙﾀﾞ全体高さ#1",
+                      "9" & vbTab & "EM10" & vbTab & "60",
+                      "10" & vbTab & "BEM6" & vbTab & "50",
+                      "11" & vbTab & "DR8.5",
+                      "[Sheet3]"}, lines.Skip(15))
+    End Sub
+
+    <Fact>
+    Public Sub SaveExcelWithoutExcelShowsMessageAndWritesNothing()
+        Dim dir = ExampleFolder()
+        Dim stub = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ExcelStub.dll")
+        Using boxes As New MessageBoxes
+            Dim w = OpenExample(boxes, dir)
+            File.Move(stub, stub & ".off")
+            Try
+                w.SaveFileDialog1.FileName = dir & "/book"
+                Run(w, "SaveExcel")
+                Assert.Equal({"Excelアプリケーションを起動できませんでした。" & vbCrLf & "Excel形式での保存は、Excelがインストールされているマシンのみ実行可能です"}, boxes.Texts)
+                Assert.False(File.Exists(dir & "/book.xls"))
+            Finally
+                File.Move(stub & ".off", stub)
+                w.Close()
+            End Try
+        End Using
+    End Sub
+
 End Class
