@@ -8,6 +8,9 @@ Public Class FormSetting
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' A Tag raises no change event, so the chosen format and sheet choice are written back here.
+        GroupBox1.DataBindings("Tag").WriteValue()
+        PanelExcel.DataBindings("Tag").WriteValue()
         My.Settings.Save()
         Me.Close()
     End Sub

@@ -51,17 +51,24 @@ Friend Module Fixture
     End Function
 
     ''' <summary>
-    ''' Resets the settings and shows the program's main window. Its Load opens Command(), here the
-    ''' test host's arguments, and the message box that follows is closed.
+    ''' Resets the settings, shows the program's main window, runs the test's job on it and closes
+    ''' it. Its Load opens Command(), here the test host's arguments, and the message box that
+    ''' follows is closed.
     ''' </summary>
-    Friend Function ShowMainWindow(ByVal boxes As MessageBoxes) As NC_Report.MainWindow
-        NC_Report.My.MySettings.Default.Reset()
-        Dim w = NC_Report.My.MyProject.Forms.MainWindow
-        w.Show()
-        Application.DoEvents()
-        boxes.Texts.Clear()
-        Return w
-    End Function
+    Friend Sub WithMainWindow(ByVal job As Action(Of NC_Report.MainWindow, MessageBoxes))
+        Using boxes As New MessageBoxes
+            NC_Report.My.MySettings.Default.Reset()
+            Dim w = NC_Report.My.MyProject.Forms.MainWindow
+            w.Show()
+            Application.DoEvents()
+            boxes.Texts.Clear()
+            Try
+                job(w, boxes)
+            Finally
+                w.Close()
+            End Try
+        End Using
+    End Sub
 
     ''' <summary>
     ''' The text of every cell of a grid, a row a line, cells joined by "|".

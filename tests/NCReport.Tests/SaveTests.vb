@@ -4,22 +4,20 @@ Imports System.Text
 Public Class SaveTests
 
     ''' <summary>
-    ''' Shows the main window with the example report and tool table open.
+    ''' Opens the example report and tool table in the main window.
     ''' </summary>
-    Private Function OpenExample(ByVal boxes As MessageBoxes, ByVal dir As String) As NC_Report.MainWindow
-        Dim w = ShowMainWindow(boxes)
+    Private Sub OpenExample(ByVal w As NC_Report.MainWindow, ByVal dir As String)
         w.OpenXML(Path.Combine(dir, "report.xml"))
         NC_Report.My.MySettings.Default.ViewTool = "工具名,ﾎﾙﾀﾞ全体高さ#1"
         w.OpenTool(Path.Combine(dir, "tools.xml"))
-        Return w
-    End Function
+    End Sub
 
     <Fact>
     Public Sub SaveTxtToSlashPathWritesEverySection()
         Dim dir = ExampleFolder()
-        Using boxes As New MessageBoxes
-            Dim w = OpenExample(boxes, dir)
-            Try
+        WithMainWindow(
+            Sub(w, boxes)
+                OpenExample(w, dir)
                 w.ProviderInfo1.Text = "株式会社 見本" & vbCrLf & "東京都"
                 w.SaveFileDialog1.FileName = dir & "/out"
                 Run(w, "SaveTXT")
@@ -36,18 +34,15 @@ Public Class SaveTests
                               "仕上げ|等高線仕上げ|1500.5|-|3000|00:21:40|",
                               "[ToolTable]",
                               "EM10|60|", "BEM6|50|", "DR8.5|-|"}, File.ReadAllLines(dir & "/out.txt", Encoding.GetEncoding("Shift-JIS")))
-            Finally
-                w.Close()
-            End Try
-        End Using
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub SaveHtmlWritesPageAndPictureNamedIn24Hours()
         Dim dir = ExampleFolder()
-        Using boxes As New MessageBoxes
-            Dim w = OpenExample(boxes, dir)
-            Try
+        WithMainWindow(
+            Sub(w, boxes)
+                OpenExample(w, dir)
                 w.SaveFileDialog1.FileName = dir & "/page.html"
                 Dim before = Now.AddSeconds(-1)
                 Run(w, "SaveHTML")
@@ -60,32 +55,27 @@ Public Class SaveTests
                 Dim saved = DateTime.ParseExact(pic, "yyyyMMdd_HHmmss", Nothing)
                 Assert.InRange(saved, before, after)
                 Assert.Equal(New Size(240, 166), Image.FromFile(Path.Combine(dir, pic & ".png")).Size)
-            Finally
-                w.Close()
-            End Try
-        End Using
+            End Sub)
     End Sub
 
     ''' <summary>
     ''' Saves the example as Excel with the given sheet choice and returns the stand-in's file.
     ''' </summary>
     Private Function SaveExcel(ByVal saveType As String, ByVal dir As String) As String()
-        Using boxes As New MessageBoxes
-            Dim w = OpenExample(boxes, dir)
-            Try
+        Dim lines As String() = Nothing
+        WithMainWindow(
+            Sub(w, boxes)
+                OpenExample(w, dir)
                 NC_Report.My.MySettings.Default.SaveType = saveType
                 w.ProviderInfo1.Text = "株式会社 見本" & vbCrLf & "東京都"
                 w.SaveFileDialog1.FileName = dir & "/book"
                 Run(w, "SaveExcel")
                 Assert.Equal({dir & "/book.xls に出力しました"}, boxes.Texts)
-                Dim lines = File.ReadAllLines(dir & "/book.xls")
+                lines = File.ReadAllLines(dir & "/book.xls")
                 Assert.Equal("31" & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & "日時 " & w.ProjectInfo14.Text, lines(5))
                 Assert.Matches("^picture\t" & Text.RegularExpressions.Regex.Escape(dir) & "/\d{8}_\d{6}\.png\t433\.7\d*\t300$", lines.Single(Function(l) l.StartsWith("picture")))
-                Return lines
-            Finally
-                w.Close()
-            End Try
-        End Using
+            End Sub)
+        Return lines
     End Function
 
     Private Shared ReadOnly InfoBlocks As String() = {
@@ -133,19 +123,19 @@ Public Class SaveTests
     Public Sub SaveExcelWithoutExcelShowsMessageAndWritesNothing()
         Dim dir = ExampleFolder()
         Dim stub = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ExcelStub.dll")
-        Using boxes As New MessageBoxes
-            Dim w = OpenExample(boxes, dir)
-            File.Move(stub, stub & ".off")
-            Try
-                w.SaveFileDialog1.FileName = dir & "/book"
-                Run(w, "SaveExcel")
-                Assert.Equal({"Excelアプリケーションを起動できませんでした。" & vbCrLf & "Excel形式での保存は、Excelがインストールされているマシンのみ実行可能です"}, boxes.Texts)
-                Assert.False(File.Exists(dir & "/book.xls"))
-            Finally
-                File.Move(stub & ".off", stub)
-                w.Close()
-            End Try
-        End Using
+        WithMainWindow(
+            Sub(w, boxes)
+                OpenExample(w, dir)
+                File.Move(stub, stub & ".off")
+                Try
+                    w.SaveFileDialog1.FileName = dir & "/book"
+                    Run(w, "SaveExcel")
+                    Assert.Equal({"Excelアプリケーションを起動できませんでした。" & vbCrLf & "Excel形式での保存は、Excelがインストールされているマシンのみ実行可能です"}, boxes.Texts)
+                    Assert.False(File.Exists(dir & "/book.xls"))
+                Finally
+                    File.Move(stub & ".off", stub)
+                End Try
+            End Sub)
     End Sub
 
 End Class
