@@ -34,13 +34,12 @@ Public Class Workbooks
 
     Public Function Open(ByVal file As String) As Workbook
         If Not IO.File.Exists(file) Then Throw New FileNotFoundException(file)
-        Return New Workbook With {.FullName = file}
+        Return New Workbook
     End Function
 End Class
 
 Public Class Workbook
     Public ReadOnly Property Sheets As New Sheets
-    Public Property FullName As String = ""
 
     Public Sub SaveAs(ByVal file As String)
         Using w As New StreamWriter(file)
@@ -65,7 +64,6 @@ Public Class Workbook
                 Next
             Next
         End Using
-        FullName = file
     End Sub
 
     Public Sub Close(Optional ByVal saveChanges As Object = Nothing)
