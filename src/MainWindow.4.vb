@@ -143,7 +143,7 @@ Partial Public Class MainWindow
         sMsg &= "               <td valign=""top"">" & ControlChars.NewLine
         ' Each line of the provider text becomes its own div. An empty line becomes "<div></div>",
         ' which is later replaced with "<div><br></div>" so the blank line keeps its height.
-        sMsg &= "                   <div>" & ProviderInfo1.Text.Replace(ControlChars.NewLine, "</div><div>") & "</div>" & ControlChars.NewLine
+        sMsg &= "                   <div>" & ProviderInfo1.Text.Replace(ControlChars.NewLine, ControlChars.Lf).Replace(ControlChars.Lf, "</div><div>") & "</div>" & ControlChars.NewLine
         sMsg &= "               </td>" & ControlChars.NewLine
         sMsg &= "           </tr>" & ControlChars.NewLine
         sMsg &= "           <tr>" & ControlChars.NewLine

@@ -358,7 +358,7 @@ Partial Class MainWindow
         Me.TotalNCTime.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.TotalNCTime.Location = New System.Drawing.Point(587, 649)
         Me.TotalNCTime.Name = "TotalNCTime"
-        Me.TotalNCTime.Size = New System.Drawing.Size(193, 12)
+        Me.TotalNCTime.Size = New System.Drawing.Size(193, 13)
         Me.TotalNCTime.TabIndex = 15
         Me.TotalNCTime.Text = "総計加工時間 00:00:00"
         Me.TotalNCTime.TextAlign = System.Drawing.ContentAlignment.TopRight

@@ -39,7 +39,7 @@ Partial Public Class MainWindow
             Pc1.Name = "Picture"
 
             Dim Addr() As String
-            Addr = Split(Me.ProviderInfo1.Text, vbCrLf)
+            Addr = Split(Me.ProviderInfo1.Text.Replace(vbCrLf, vbLf), vbLf)
 
             ' Columns 1-7 hold the provider block and columns 9-15 the project block, leaving
             ' column 8 as a gap; row 27 is the grey title row of both.

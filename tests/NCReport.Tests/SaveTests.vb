@@ -120,6 +120,26 @@ Public Class SaveTests
     End Sub
 
     <Fact>
+    Public Sub ProviderLinesEndedByLfAloneAreSplitInHtmlAndExcel()
+        Dim dir = ExampleFolder()
+        WithMainWindow(
+            Sub(w, boxes)
+                OpenExample(w, dir)
+                NC_Report.My.MySettings.Default.SaveType = "1"
+                w.ProviderInfo1.Text = "line 1" & vbLf & "line 2"
+                w.SaveFileDialog1.FileName = dir & "/page.html"
+                Run(w, "SaveHTML")
+                w.SaveFileDialog1.FileName = dir & "/book"
+                Run(w, "SaveExcel")
+                Assert.Contains("<div>line 1</div><div>line 2</div>", File.ReadAllText(dir & "/page.html", Encoding.GetEncoding("Shift-JIS")))
+                Dim lines = File.ReadAllLines(dir & "/book.xls")
+                Assert.StartsWith("28" & vbTab & "line 1" & vbTab, lines(2))
+                Assert.StartsWith("29" & vbTab & "line 2" & vbTab, lines(3))
+                Assert.StartsWith("37" & vbTab & "ツールパス名" & vbTab, lines(8))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SaveExcelWithoutExcelShowsMessageAndWritesNothing()
         Dim dir = ExampleFolder()
         Dim stub = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ExcelStub.dll")
