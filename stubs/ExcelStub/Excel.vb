@@ -3,7 +3,6 @@
 ' as plain text, a line [name] per sheet, a line per row that holds a value (the row number, then
 ' the values by column, separated by tabs) and a line per picture. Colours and borders are kept
 ' but not written.
-Imports System.Collections.Generic
 Imports System.IO
 Imports System.Runtime.InteropServices
 
