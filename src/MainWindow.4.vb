@@ -67,8 +67,8 @@ Partial Public Class MainWindow
 
         ' ファイル名を決定する
         wFile = ""
-        ' EndsWith is case-sensitive here, so a name ending in ".TXT" still gets ".txt" appended.
-        If SaveFileDialog1.FileName.EndsWith(".txt") Then
+        ' The extension is matched in any case, so a name ending in ".TXT" is kept as it is.
+        If SaveFileDialog1.FileName.EndsWith(".txt", StringComparison.OrdinalIgnoreCase) Then
             wFile = SaveFileDialog1.FileName
         Else
             wFile = SaveFileDialog1.FileName & ".txt"
@@ -78,13 +78,16 @@ Partial Public Class MainWindow
             ' 書き込み
             sw = New StreamWriter(wFile, False, System.Text.Encoding.GetEncoding("Shift-JIS"))
             sw.Write(sMsg)
+        Catch
+            MessageBox.Show(SaveFileDialog1.FileName & " への出力に失敗しました", "NC Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return 0
         Finally
             ' sw stays Nothing if the StreamWriter constructor throws, so Close is guarded.
             If sw IsNot Nothing Then
                 sw.Close()
             End If
-            MessageBox.Show(SaveFileDialog1.FileName & " に出力しました", "NC Report", MessageBoxButtons.OK)
         End Try
+        MessageBox.Show(SaveFileDialog1.FileName & " に出力しました", "NC Report", MessageBoxButtons.OK)
 
         Return 0
 
@@ -218,7 +221,7 @@ Partial Public Class MainWindow
         wFile = ""
         ' ".htm" is accepted as it is. Any other name gets ".html" appended, including one that
         ' ends in ".txt".
-        If SaveFileDialog1.FileName.EndsWith(".html") Or SaveFileDialog1.FileName.EndsWith(".htm") Then
+        If SaveFileDialog1.FileName.EndsWith(".html", StringComparison.OrdinalIgnoreCase) Or SaveFileDialog1.FileName.EndsWith(".htm", StringComparison.OrdinalIgnoreCase) Then
             wFile = SaveFileDialog1.FileName
         Else
             wFile = SaveFileDialog1.FileName & ".html"
@@ -228,12 +231,15 @@ Partial Public Class MainWindow
             ' 書き込み
             sw = New StreamWriter(wFile, False, System.Text.Encoding.GetEncoding("Shift-JIS"))
             sw.Write(sMsg)
+        Catch
+            MessageBox.Show(SaveFileDialog1.FileName & " への出力に失敗しました", "NC Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return rValue
         Finally
             If sw IsNot Nothing Then
                 sw.Close()
             End If
-            MessageBox.Show(SaveFileDialog1.FileName & " に出力しました", "NC Report", MessageBoxButtons.OK)
         End Try
+        MessageBox.Show(SaveFileDialog1.FileName & " に出力しました", "NC Report", MessageBoxButtons.OK)
 
         Return rValue
 

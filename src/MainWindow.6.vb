@@ -64,7 +64,10 @@ Partial Public Class MainWindow
 
     Private Sub PictureBox1_DoubleClick(sender As Object, e As System.EventArgs) Handles PICTURE_IToolStripMenuItem.Click, PictureBox1.DoubleClick
         If OpenFileDialog2.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+            Dim OldImage As Image = PictureBox1.Image
             PictureBox1.Image = Image.FromFile(OpenFileDialog2.FileName)
+            ' The picture it replaces keeps its file locked until it is disposed.
+            If OldImage IsNot Nothing Then OldImage.Dispose()
         End If
     End Sub
 
@@ -101,8 +104,12 @@ Partial Public Class MainWindow
                     PictureBox1.Image = Nothing
                 End If
                 ' Deletion failures are ignored so that closing the window never raises an error.
+                ' Each file has its own Try, so a failure on the report still deletes the picture.
                 Try
                     My.Computer.FileSystem.DeleteFile(Command)
+                Catch
+                End Try
+                Try
                     My.Computer.FileSystem.DeleteFile(cDir & "\" & cPicName)
                 Catch
                 End Try

@@ -174,7 +174,7 @@ Public Class ToolViewSetting
         ListRightItem.Items.Clear()
         ' The right list must be filled before CreateLst, so that saved items are left out of the
         ' left list.
-        Dim TempLst() As String = Split(My.Settings.ViewTool, ",")
+        Dim TempLst() As String = My.Settings.ViewTool.Split({","c}, StringSplitOptions.RemoveEmptyEntries)
         For i = 0 To TempLst.Length - 1
             ListRightItem.Items.Add(TempLst(i))
         Next

@@ -144,7 +144,7 @@ Partial Public Class MainWindow
         End If
 
         Dim FNAME As String = ""
-        If Me.SaveFileDialog1.FileName.EndsWith(".xls") Then
+        If Me.SaveFileDialog1.FileName.EndsWith(".xls", StringComparison.OrdinalIgnoreCase) Then
             FNAME = Me.SaveFileDialog1.FileName
         Else
             FNAME = Me.SaveFileDialog1.FileName & ".xls"

@@ -140,6 +140,22 @@ Public Class SaveTests
     End Sub
 
     <Fact>
+    Public Sub SaveTxtAndHtmlIntoMissingFolderSayTheyFailed()
+        Dim dir = ExampleFolder()
+        WithMainWindow(
+            Sub(w, boxes)
+                OpenExample(w, dir)
+                w.SaveFileDialog1.FileName = dir & "/missing/out"
+                Run(w, "SaveTXT")
+                w.SaveFileDialog1.FileName = dir & "/missing/page.html"
+                Run(w, "SaveHTML")
+                Assert.Equal({dir & "/missing/out への出力に失敗しました",
+                              "画像の保存に失敗しました",
+                              dir & "/missing/page.html への出力に失敗しました"}, boxes.Texts)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SaveExcelWithoutExcelShowsMessageAndWritesNothing()
         Dim dir = ExampleFolder()
         Dim stub = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ExcelStub.dll")
