@@ -19,7 +19,7 @@ Public Class FormSetting
     ''' This also fires for the button being unchecked, so it reads the current states rather than
     ''' the sender.
     ''' </summary>
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioExcel.CheckedChanged, RadioTXT.CheckedChanged, RadioHTML.CheckedChanged
+    Private Sub RadioFormat_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioExcel.CheckedChanged, RadioTXT.CheckedChanged, RadioHTML.CheckedChanged
         If RadioExcel.Checked = True Then
             GroupBox1.Tag = "1"
             PanelExcel.Enabled = True

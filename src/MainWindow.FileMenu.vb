@@ -5,7 +5,7 @@ Partial Public Class MainWindow
         Me.Close()
     End Sub
 
-    Private Sub ButtonSelFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSaveFile.Click, MenuSaveFile.Click
+    Private Sub ButtonSaveFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSaveFile.Click, MenuSaveFile.Click
         ' Format is compared as a string, and any value other than "1", "2" or "3" makes the click
         ' do nothing, without showing a dialog.
         Select Case My.Settings.Format

@@ -906,7 +906,7 @@ Partial Public Class MainWindow
         End Select
 
     End Function
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPrint.Click
+    Private Sub ButtonPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPrint.Click
 
         PrintForm(Me)
 
