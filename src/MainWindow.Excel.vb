@@ -1,9 +1,3 @@
-Imports System
-Imports System.Drawing
-Imports System.Drawing.Printing
-Imports System.Windows.Forms
-Imports Microsoft.Win32
-
 Partial Public Class MainWindow
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,4 @@
 Option Explicit On
-Imports System.Drawing.Drawing2D
-Imports System.Drawing.Printing
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class MainWindow
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,3 @@
-Imports Microsoft.VisualBasic
-
 Public Class ToolViewSetting
 
     Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
