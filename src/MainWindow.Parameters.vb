@@ -949,7 +949,7 @@ Partial Public Class MainWindow
         Dim hdcCtrl As IntPtr = gCtrl.GetHdc()
         Dim hdcImg As IntPtr = gImg.GetHdc()
         BitBlt(hdcImg, 0, 0, mImage.Width, mImage.Height, _
-               hdcCtrl, 0, 0, CInt(SRCCOPY))
+               hdcCtrl, 0, 0, SRCCOPY)
 
         gCtrl.ReleaseHdc(hdcCtrl)
         gImg.ReleaseHdc(hdcImg)

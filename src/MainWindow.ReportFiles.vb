@@ -5,8 +5,6 @@ Imports System.Drawing.Imaging
 Partial Public Class MainWindow
     Inherits System.Windows.Forms.Form
 
-    'XMLから取得した変換テーブルにあるID(表示する項目)を入れる
-
     ' タブの中のテキストファイルを保存
     Private Function SaveTXT() As Integer
 
@@ -101,7 +99,6 @@ Partial Public Class MainWindow
         Dim wFile As String
         Dim wPicFile As String = ""
         Dim sPicFile As String = ""
-        Dim rValue As Integer
         Dim sMsg As String = ""
 
         ' 画像を保存
@@ -214,7 +211,7 @@ Partial Public Class MainWindow
         sMsg &= "   </body>" & ControlChars.NewLine
         sMsg &= "</html>" & ControlChars.NewLine
 
-        ' Waordpressの仕様に合わせる
+        ' WordPressの仕様に合わせる
         sMsg = sMsg.Replace("<div></div>", "<div><br></div>")
 
         ' ファイル名を決定する
@@ -233,7 +230,7 @@ Partial Public Class MainWindow
             sw.Write(sMsg)
         Catch
             MessageBox.Show(SaveFileDialog1.FileName & " への出力に失敗しました", "NC Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Return rValue
+            Return 0
         Finally
             If sw IsNot Nothing Then
                 sw.Close()
@@ -241,7 +238,7 @@ Partial Public Class MainWindow
         End Try
         MessageBox.Show(SaveFileDialog1.FileName & " に出力しました", "NC Report", MessageBoxButtons.OK)
 
-        Return rValue
+        Return 0
 
     End Function
 

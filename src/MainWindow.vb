@@ -11,8 +11,8 @@ Partial Public Class MainWindow
     Friend WithEvents ToolSetting_IToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     Dim memoryImage As Bitmap
-    Dim ValID() As Integer '未使用
-    Dim ToolPathName As String = "" 'NCツールXMLのフォルダパス
+    Dim ValID() As Integer 'XMLから取得した変換テーブルにあるID(表示する項目)を入れる
+    Dim ToolPathName As String = "" 'ツールパス名
     Dim cDir As String = "" 'カレントディレクトリ保存用
     Dim cPicName As String = ""
     Dim CimEstart As Boolean
